@@ -1,0 +1,25 @@
+Public Class frmImageGrabber
+
+    ''' <summary>
+    ''' Rebuilds the list on each grab. Each entry is an image element's full tag markup, and the
+    ''' label shows the Document.Images count.
+    ''' </summary>
+    Private Sub btnGrabImages_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGrabImages.Click
+        Dim curImageCount As Integer = frmMain.webBrowse.Document.Images.Count
+        lstImages.Items.Clear()
+        lblImageCount.Text = "Image Count: " + curImageCount.ToString
+        For i As Integer = 0 To curImageCount - 1
+            lstImages.Items.Add(frmMain.webBrowse.Document.Images(i).OuterHtml)
+        Next
+    End Sub
+
+    Private Sub btnDownload_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDownload.Click
+        Dim curImageCount As Integer = frmMain.webBrowse.Document.All.Count
+        lblImageCount.Text = "Image Count: " + curImageCount.ToString
+        Dim imageString As String = lstImages.SelectedItem.ToString
+    End Sub
+
+    Private Sub btnClear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClear.Click
+        lstImages.Items.Clear()
+    End Sub
+End Class

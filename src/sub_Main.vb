@@ -1,0 +1,10 @@
+Module sub_Main
+    ''' <summary>
+    ''' Shared across the whole program; holds 0 until something assigns it.
+    ''' </summary>
+    Public favoritesCount As Int32
+    Public Sub main()
+
+    End Sub
+
+End Module

@@ -14,7 +14,7 @@ Public Class frmImageGrabber
     End Sub
 
     Private Sub btnDownload_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDownload.Click
-        Dim curImageCount As Integer = frmMain.webBrowse.Document.All.Count
+        Dim curImageCount As Integer = frmMain.webBrowse.Document.Images.Count
         lblImageCount.Text = "Image Count: " + curImageCount.ToString
         Dim imageString As String = lstImages.SelectedItem.ToString
     End Sub

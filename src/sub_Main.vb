@@ -4,7 +4,7 @@ Module sub_Main
     ''' </summary>
     Public favoritesCount As Int32
     Public Sub main()
-
+        Application.Run(frmMain)
     End Sub
 
 End Module

@@ -17,6 +17,11 @@ Public Class frmImageGrabber
         Dim curImageCount As Integer = frmMain.webBrowse.Document.Images.Count
         lblImageCount.Text = "Image Count: " + curImageCount.ToString
         Dim imageString As String = lstImages.SelectedItem.ToString
+        ' The address runs from just after "src=" and its double quote to the next double quote.
+        Dim charLocation As Integer = imageString.IndexOf("src=") + 5
+        Dim lengthLocation As Integer = imageString.IndexOf(Chr(34), charLocation)
+        Dim imageAddress As New Uri(frmMain.webBrowse.Url, imageString.Substring(charLocation, lengthLocation - charLocation))
+        My.Computer.Network.DownloadFile(imageAddress, IO.Path.Combine(My.Computer.FileSystem.SpecialDirectories.MyPictures, IO.Path.GetFileName(imageAddress.LocalPath)), "", "", False, 100000, True)
     End Sub
 
     Private Sub btnClear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClear.Click

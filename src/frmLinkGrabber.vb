@@ -21,9 +21,9 @@ Public Class frmLinkGrabber
                 ' Collection is 1-based, unlike the 0-based Links, so this loop starts at 1.
                 For i = 1 To linkCollection.Count()
                     link = linkCollection.Item(i).ToString()
-                    ' Reading starts 7 characters past where "href=" begins; with "href=" at index
-                    ' 3, reading starts at index 10.
-                    charLocation = link.IndexOf("href=") + 7
+                    ' Reading starts 6 characters past where "href=" begins, just after its double
+                    ' quote; with "href=" at index 3, reading starts at index 9.
+                    charLocation = link.IndexOf("href=") + 6
                     ' Reading ends at the next double quote. If none follows, the length goes
                     ' negative and Substring throws.
                     lengthLocation = link.IndexOf(Chr(34), charLocation)

@@ -9,9 +9,9 @@ Module Page
     ''' <summary>
     ''' Starts the forms anew, writes a page with two images and two links into a new temporary
     ''' folder, with the image files beside it, and loads it in frmMain as a user does: its path
-    ''' typed, then Go. Returns the folder.
+    ''' typed, then Go.
     ''' </summary>
-    Function Load() As String
+    Sub Load()
         Dim folder As String = IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())
         IO.Directory.CreateDirectory(folder)
         IO.File.WriteAllBytes(IO.Path.Combine(folder, "one.png"), New Byte() {137, 80, 78, 71, 1})
@@ -26,6 +26,5 @@ Module Page
         main.Show()
         main.txtAddress.Text = IO.Path.Combine(folder, "page.html")
         main.btnGo.PerformClick()
-        Return folder
-    End Function
+    End Sub
 End Module

@@ -17,9 +17,15 @@ Public Class frmImageGrabber
         Dim curImageCount As Integer = frmMain.webBrowse.Document.Images.Count
         lblImageCount.Text = "Image Count: " + curImageCount.ToString
         Dim imageString As String = lstImages.SelectedItem.ToString
-        ' The address runs from just after "src=" and its double quote to the next double quote.
-        Dim charLocation As Integer = imageString.IndexOf("src=") + 5
-        Dim lengthLocation As Integer = imageString.IndexOf(Chr(34), charLocation)
+        ' The address runs from just after "src=" and its quote, if it has one, to the matching
+        ' quote, or to the next space or ">" when it has none.
+        Dim charLocation As Integer = imageString.IndexOf("src=") + 4
+        Dim endChars As String = " >"
+        If imageString(charLocation) = Chr(34) OrElse imageString(charLocation) = "'" Then
+            endChars = imageString(charLocation)
+            charLocation += 1
+        End If
+        Dim lengthLocation As Integer = imageString.IndexOfAny(endChars.ToCharArray(), charLocation)
         Dim imageAddress As New Uri(frmMain.webBrowse.Url, imageString.Substring(charLocation, lengthLocation - charLocation))
         My.Computer.Network.DownloadFile(imageAddress, IO.Path.Combine(My.Computer.FileSystem.SpecialDirectories.MyPictures, IO.Path.GetFileName(imageAddress.LocalPath)), "", "", False, 100000, True)
     End Sub

@@ -18,15 +18,19 @@ Public Class frmLinkGrabber
             If chkParse.Checked Then
                 Dim charLocation As Integer
                 Dim lengthLocation As Integer
+                Dim endChars As String
                 ' Collection is 1-based, unlike the 0-based Links, so this loop starts at 1.
                 For i = 1 To linkCollection.Count()
                     link = linkCollection.Item(i).ToString()
-                    ' Reading starts 6 characters past where "href=" begins, just after its double
-                    ' quote; with "href=" at index 3, reading starts at index 9.
-                    charLocation = link.IndexOf("href=") + 6
-                    ' Reading ends at the next double quote. If none follows, the length goes
-                    ' negative and Substring throws.
-                    lengthLocation = link.IndexOf(Chr(34), charLocation)
+                    ' Reading starts just after "href=" and its quote, if it has one, and ends at
+                    ' the matching quote, or at the next space or ">" when it has none.
+                    charLocation = link.IndexOf("href=") + 5
+                    endChars = " >"
+                    If link(charLocation) = Chr(34) OrElse link(charLocation) = "'" Then
+                        endChars = link(charLocation)
+                        charLocation += 1
+                    End If
+                    lengthLocation = link.IndexOfAny(endChars.ToCharArray(), charLocation)
                     lstLinks.Items.Add(link.Substring(charLocation, lengthLocation - charLocation))
                 Next
                 lblLinkCount.Text = "Link Count: " + lstLinks.Items.Count.ToString

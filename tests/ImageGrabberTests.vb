@@ -15,7 +15,7 @@ Public Class ImageGrabberTests
     <Fact>
     Public Sub GrabImagesListsEachTag()
         Dim grabber = GrabImages()
-        Assert.Equal({"<img src=""one.png"" alt=""one"">", "<img src=""two.gif"">"}, grabber.lstImages.Items.Cast(Of String)())
+        Assert.Equal({"<img src=""one.png"" alt=""one"">", "<img src=two.gif>"}, grabber.lstImages.Items.Cast(Of String)())
         Assert.Equal("Image Count: 2", grabber.lblImageCount.Text)
     End Sub
 

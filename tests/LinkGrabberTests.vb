@@ -20,7 +20,7 @@ Public Class LinkGrabberTests
 
         grabber.chkParse.Checked = False
         grabber.btnGrabLinks.PerformClick()
-        Assert.Equal({"<a href=""http://a.test/one"">One &amp; all</a>", "<a href=""two.html"">Two</a>"}, grabber.lstLinks.Items.Cast(Of String)())
+        Assert.Equal({"<a href=""http://a.test/one"">One &amp; all</a>", "<a href='two.html'>Two</a>"}, grabber.lstLinks.Items.Cast(Of String)())
 
         grabber.rbText.Checked = True
         grabber.btnGrabLinks.PerformClick()

@@ -19,7 +19,7 @@ Public Class MainTests
     Public Sub GoLoadsTheTypedPage()
         Page.Load()
         Dim document = Program.Forms.frmMain.webBrowse.Document
-        Assert.Equal({"<img src=""one.png"" alt=""one"">", "<img src=""two.gif"">"}, document.Images.Select(Function(image) image.OuterHtml))
+        Assert.Equal({"<img src=""one.png"" alt=""one"">", "<img src=two.gif>"}, document.Images.Select(Function(image) image.OuterHtml))
         Assert.Equal({"One & all", "Two"}, document.Links.Select(Function(link) link.OuterText))
     End Sub
 

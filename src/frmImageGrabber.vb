@@ -16,6 +16,9 @@ Public Class frmImageGrabber
     Private Sub btnDownload_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDownload.Click
         Dim curImageCount As Integer = frmMain.webBrowse.Document.Images.Count
         lblImageCount.Text = "Image Count: " + curImageCount.ToString
+        If lstImages.SelectedItem Is Nothing Then
+            Exit Sub
+        End If
         Dim imageString As String = lstImages.SelectedItem.ToString
         ' The address runs from just after "src=" and its quote, if it has one, to the matching
         ' quote, or to the next space or ">" when it has none.

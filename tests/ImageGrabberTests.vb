@@ -22,6 +22,8 @@ Public Class ImageGrabberTests
     <Fact>
     Public Sub DownloadSavesTheSelectedImageInMyPictures()
         Dim grabber = GrabImages()
+        ' With nothing selected there is nothing to save.
+        grabber.btnDownload.PerformClick()
         grabber.lstImages.SelectedIndex = 1
         Dim saved As String = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.MyPictures), "two.gif")
         ' A new Linux account may have no Pictures folder yet; Windows always has one.

@@ -43,8 +43,8 @@ Public Class frmLinkGrabber
         Else
             For i = 0 To curLinkCount - 1
                 lstLinks.Items.Add(frmMain.webBrowse.Document.Links(i).OuterText)
-                lblLinkCount.Text = "Link Count: " + lstLinks.Items.Count.ToString
             Next
+            lblLinkCount.Text = "Link Count: " + lstLinks.Items.Count.ToString
         End If
     End Sub
 

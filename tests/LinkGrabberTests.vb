@@ -31,6 +31,13 @@ Public Class LinkGrabberTests
         grabber.btnGrabLinks.PerformClick()
         Assert.Equal({"One & all", "Two", "One & all", "Two"}, grabber.lstLinks.Items.Cast(Of String)())
         Assert.Equal("Link Count: 4", grabber.lblLinkCount.Text)
+
+        grabber.chkClear.Checked = True
+        Program.Forms.frmMain.txtAddress.Text = New Uri(Program.Forms.frmMain.webBrowse.Url, "empty.html").LocalPath
+        Program.Forms.frmMain.btnGo.PerformClick()
+        grabber.btnGrabLinks.PerformClick()
+        Assert.Empty(grabber.lstLinks.Items)
+        Assert.Equal("Link Count: 0", grabber.lblLinkCount.Text)
     End Sub
 
     <Fact>

@@ -24,7 +24,7 @@ Public Class frmImageGrabber
         ' quote, or to the next space or ">" when it has none.
         Dim charLocation As Integer = imageString.IndexOf("src=") + 4
         Dim endChars As String = " >"
-        If imageString(charLocation) = Chr(34) OrElse imageString(charLocation) = "'" Then
+        If imageString(charLocation) = ControlChars.Quote OrElse imageString(charLocation) = "'" Then
             endChars = imageString(charLocation)
             charLocation += 1
         End If

@@ -26,7 +26,7 @@ Public Class frmLinkGrabber
                     ' the matching quote, or at the next space or ">" when it has none.
                     charLocation = link.IndexOf("href=") + 5
                     endChars = " >"
-                    If link(charLocation) = Chr(34) OrElse link(charLocation) = "'" Then
+                    If link(charLocation) = ControlChars.Quote OrElse link(charLocation) = "'" Then
                         endChars = link(charLocation)
                         charLocation += 1
                     End If
